@@ -1,0 +1,627 @@
+Imports System.Data.SqlClient
+Partial Public Class Fares
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Validates the search fields, builds the fare-display modifiers, runs Amad.FareDisplay and
+    ''' fills one grid row per fare. If the tax box is checked, each row also gets taxes from the
+    ''' Tax table. Every early exit happens before the grid is cleared, so the previous results stay
+    ''' visible.
+    ''' </summary>
+    Public Sub getPrice()
+
+        Me.Refresh()
+
+
+        TmpAir = ""
+
+        Dim ReBo As Boolean
+        Dim i As Integer
+
+        Dim RufBA As MDIParent1
+
+        Dim Offices As String
+        Dim Curr As String
+        Dim tax As Double
+        Dim StrQ As String
+        Dim FareClasLine As String
+        Dim TaxQ As String
+        Dim TaxCmd As ADODB.Command
+
+        ' With no registered office, the search stops here and tab index 6 opens.
+        If AMOfficeID = "" Then
+            TabControl1.SelectTab(6)
+            MsgBox("Please register your License for this software first!")
+
+            Exit Sub
+
+        End If
+
+        ' An empty field or a single "D" means today.
+        If TextBoxDepDate.Text = "" Or TextBoxDepDate.Text = "D" Then
+
+            TextBoxDepDate.Text = Format(Now, "short date")
+
+        End If
+
+        If FromCity.Text = "" Then
+
+            MsgBox("Please enter a Departure City!")
+            FromCity.Focus()
+            Exit Sub
+        End If
+
+        If ToCity.Text = "" Then
+            MsgBox("Please enter an Arrival City!")
+            ToCity.Focus()
+
+            Exit Sub
+        End If
+
+
+        If TextBoxDepDate.Text = "" Then
+            MsgBox("Please enter a Departure Date!")
+            TextBoxDepDate.Focus()
+
+
+            Exit Sub
+        End If
+
+
+        ' The return date is optional. If it is given, it must parse and must not be earlier than
+        ' departure. The same day is accepted.
+        If Len(TextBoxReturnDate.Text) > 0 Then
+            If IsDate(TextBoxReturnDate.Text) Then
+
+                If CDate(TextBoxDepDate.Text) > CDate(TextBoxReturnDate.Text) Then
+                    MsgBox("Return Date must be after Departure Date!")
+                    TextBoxDepDate.Focus()
+                    Exit Sub
+                End If
+            Else
+                MsgBox("Please enter a correct Return Date!")
+
+                TextBoxReturnDate.Focus()
+                Exit Sub
+
+            End If
+        End If
+
+        If IsDate(TextBoxReturnDate.Text) Then
+
+            TextBoxReturnDate.Text = Format(CDate(TextBoxReturnDate.Text), "short date")
+        End If
+
+        Me.Cursor = Cursors.WaitCursor
+
+        RufBA = Me.MdiParent
+
+        RufBA.TsB.Value = 10
+
+        ' "DEFAULT" sends an empty currency to FareDisplay.
+        If RufBA.ToolStripComboBoxCUR.Text = "DEFAULT" Then
+            Curr = ""
+        Else
+            Curr = RufBA.ToolStripComboBoxCUR.Text
+
+        End If
+        RufBA.TsT.Text = "Please Wait!"
+        Me.Text = "Fares from " & FromCity.Text & " to " & ToCity.Text & " | Departure " & TextBoxDepDate.Text
+        WebB.Navigate("http://www.faremap.example/MapFare.aspx?MapCity=" & CityToAirPort(FromCity.Text & ";" & ToCity.Text))
+        Me.TextBoxCityMap.Text = CityToAirPort(FromCity.Text & ";" & ToCity.Text)
+        If CheckBoxOW.Checked Then
+            Me.Text = Me.Text & " | OW fare"
+
+        End If
+        If CheckBoxBussines.Checked Then
+            Me.Text = Me.Text & " | Bussines fare"
+
+        End If
+        If CheckBoxPublich.Checked Then
+            Me.Text = Me.Text & " | Only Publish fare"
+
+        End If
+
+        ' Only these two office names are passed through. Any other selection sends an empty
+        ' office.
+        If RufBA.ToolStripComboBoxOffice.Text = "OBSAVIO" Then
+
+            Offices = "OBSAVIO"
+        ElseIf RufBA.ToolStripComboBoxOffice.Text = "DANE" Then
+
+            Offices = "DANE"
+
+        Else
+
+            Offices = ""
+        End If
+
+        RufBA.TsB.Value = 20
+
+        ' A blank airline or "*" searches all airlines. Example: airline LH with Business and OW
+        ' checked gives "ALH/R,UP/KC/IO".
+        If AirLineTxt.Text = "" Or AirLineTxt.Text = "*" Then
+            If CheckBoxPublich.Checked Then
+
+                StrQ = "S"
+            Else
+                StrQ = "R,UP"
+
+            End If
+        Else
+
+            StrQ = "A" & AirLineTxt.Text & "/R,UP"
+
+        End If
+        If CheckBoxBussines.Checked Then
+            If Len(StrQ) > 0 Then
+                StrQ = StrQ & "/KC"
+
+            Else
+                StrQ = StrQ & "KC"
+
+            End If
+        End If
+        If CheckBoxOW.Checked Then
+            If Len(StrQ) > 0 Then
+                StrQ = StrQ & "/IO"
+
+            Else
+                StrQ = StrQ & "IO"
+
+            End If
+        End If
+
+        RufBA.TsB.Value = 50
+        ' A round trip without a usable return date (under 5 characters) cannot have availability
+        ' checked, so the option is switched off.
+        If CheckBoxOW.Checked = False Then
+            If Len(TextBoxReturnDate.Text) < 5 Then
+                CheckBoxAv.Checked = False
+            End If
+
+        End If
+
+        Dim ddOUT As String = TextBoxDepDate.Text
+
+        ' For a week search, both dates move back NumDayBefore days. This happens only if the
+        ' moved date is still later than this time yesterday. Example: departure 10 days ahead and
+        ' NumDayBefore 3 means the search starts 7 days ahead.
+        If CheckBoxWeek.Checked Then
+
+            If (IsDate(TextBoxDepDate.Text)) Then
+                If CDate(TextBoxDepDate.Text).AddDays(-NumDayBefore.Value) > Now.AddDays(-1) Then
+                    ddOUT = CDate(TextBoxDepDate.Text).AddDays(-NumDayBefore.Value)
+
+                End If
+            End If
+        End If
+
+        Dim ddIN As String = TextBoxReturnDate.Text
+        If CheckBoxWeek.Checked Then
+
+            If (IsDate(TextBoxReturnDate.Text)) Then
+                If CDate(TextBoxReturnDate.Text).AddDays(-NumDayBefore.Value) > Now.AddDays(-1) Then
+                    ddIN = CDate(TextBoxReturnDate.Text).AddDays(-NumDayBefore.Value)
+                End If
+            End If
+        End If
+
+        FareStr = Amad.FareDisplay("", "", FromCity.Text, ToCity.Text, _
+                                airDate(ddOUT, 1), airDate(ddIN, 1), StrQ, _
+        Offices, CheckBoxAv.Checked, TextBoxNoOfPax.Text, ComboBoxNoAva.Text, CheckBoxWeek.Checked, Curr)
+
+        ' Any code other than "OK" is shown as the message, and the current rows are kept.
+        If FareStr.ErrorCode <> "OK" Then
+
+            MsgBox(FareStr.ErrorCode)
+            RufBA.TsB.Value = 0
+            Me.Cursor = Cursors.Default
+
+
+            Exit Sub
+        End If
+
+        DataGridViewFare.Rows.Clear()
+
+        RufBA.TsB.Value = 60
+
+        ' Any exception while setting the row count is reported as "no fares", for example a
+        ' negative count.
+        Try
+            DataGridViewFare.RowCount = FareStr.NoOfFares
+
+        Catch ex As Exception
+            MsgBox("Sorry, no fares available!")
+            Me.Cursor = Cursors.Default
+            RufBA.TsB.Value = 0
+            RufBA.TsT.Text = "OK"
+
+            Exit Sub
+        End Try
+        ' Rows alternate between light grey and white, starting with grey. The fare-name colours
+        ' below overwrite this.
+        ReBo = True
+        tax = 0.0
+        RufBA.TsB.Value = 70
+        For i = 0 To FareStr.NoOfFares - 1
+
+            If ReBo = True Then
+                DataGridViewFare.Rows(i).DefaultCellStyle.BackColor = Color.FromArgb(250, 250, 250)
+                ReBo = False
+
+            Else
+                DataGridViewFare.Rows(i).DefaultCellStyle.BackColor = Color.White
+
+                ReBo = True
+
+            End If
+
+            If FareStr.FareD(i).IsOK Then
+                If CheckBoxAv.Checked Then
+                    ' This compares the combo text with i - 1, so a value of 3 marks rows 0 to 3.
+                    If ComboBoxNoAva.Text > i - 1 Then
+                        DataGridViewFare.Rows(i).Cells(16).Style.BackColor = Color.Green
+                        DataGridViewFare.Rows(i).Cells(17).Value = FareStr.FareD(i).allScreen
+                        DataGridViewFare.Rows(i).Cells(15).ToolTipText = FareStr.FareD(i).allScreen
+                        ' If the available flight is on a different day from the requested one,
+                        ' that date replaces the fare date in the cell and is shown in red on
+                        ' light green.
+                        If FareStr.FareD(i).FlightOut <> Nothing Then
+                            If CDate(FareStr.FareD(i).FlightOut) <> CDate(TextBoxDepDate.Text) AndAlso IsDate(TextBoxDepDate.Text) Then
+                                DataGridViewFare.Rows(i).Cells(11).Value = FareStr.FareD(i).FlightOut
+
+                                DataGridViewFare.Rows(i).Cells(11).Style.BackColor = Color.LightGreen
+                                DataGridViewFare.Rows(i).Cells(11).Style.ForeColor = Color.Red
+                            End If
+                        End If
+
+                        If FareStr.FareD(i).FlightReturn <> Nothing Then
+                            If CDate(FareStr.FareD(i).FlightReturn) <> CDate(TextBoxReturnDate.Text) AndAlso IsDate(TextBoxReturnDate.Text) Then
+                                DataGridViewFare.Rows(i).Cells(12).Value = FareStr.FareD(i).FlightReturn
+                                DataGridViewFare.Rows(i).Cells(12).Style.BackColor = Color.LightGreen
+                                DataGridViewFare.Rows(i).Cells(12).Style.ForeColor = Color.Red
+                            End If
+
+                        End If
+
+                    End If
+
+                End If
+
+                ' Column 16 is green for every valid fare, whether or not availability was
+                ' checked.
+                DataGridViewFare.Rows(i).Cells(16).Style.BackColor = Color.Green
+
+            Else
+                If CheckBoxAv.Checked Then
+                    If ComboBoxNoAva.Text > i - 1 Then
+                        DataGridViewFare.Rows(i).Cells(16).Style.BackColor = Color.Red
+                        DataGridViewFare.Rows(i).Cells(17).Value = FareStr.FareD(i).allScreen
+                        DataGridViewFare.Rows(i).Cells(15).ToolTipText = FareStr.FareD(i).allScreen
+                    End If
+                End If
+
+
+            End If
+
+
+            ' These are substring matches, and later blocks overwrite earlier colours. For
+            ' example, any name containing "IT" gets the blue-grey colour, even if it also matched
+            ' "YOUTH".
+            If InStr(FareStr.FareD(i).FareName, "ZZ") > 0 Or
+            InStr(FareStr.FareD(i).FareName, "YOUTH") > 0 Or
+            InStr(FareStr.FareD(i).FareName, "YOUNG") > 0 Or
+            InStr(FareStr.FareD(i).FareName, "SDR") > 0 Then
+                DataGridViewFare.Rows(i).DefaultCellStyle.BackColor = Color.FromArgb(191, 216, 112)
+
+            End If
+            If InStr(FareStr.FareD(i).FareName, "PAK") > 0 Or
+            InStr(FareStr.FareD(i).FareName, "IT") > 0 Or
+            InStr(FareStr.FareD(i).FareName, "OP1") > 0 Then
+                DataGridViewFare.Rows(i).DefaultCellStyle.BackColor = Color.FromArgb(207, 223, 224)
+
+            End If
+
+
+            If InStr(FareStr.FareD(i).FareName, "TOP") > 0 Or
+            InStr(FareStr.FareD(i).FareName, "IT") > 0 Or
+            InStr(FareStr.FareD(i).FareName, "OP1") > 0 Then
+                DataGridViewFare.Rows(i).DefaultCellStyle.BackColor = Color.FromArgb(207, 223, 224)
+
+            End If
+
+            DataGridViewFare.Rows(i).Cells(1).Value = FareStr.FareD(i).Airline
+            DataGridViewFare.Rows(i).Cells(2).Value = FromCity.Text
+            DataGridViewFare.Rows(i).Cells(3).Value = ToCity.Text
+            ' A fare of zero leaves column 4 empty. The header is set from whichever fare type is
+            ' being listed.
+            If CheckBoxOW.Checked Then
+                If FareStr.FareD(i).OWfare <> 0 Then
+                    DataGridViewFare.Rows(i).Cells(4).Value = FareStr.FareD(i).OWfare
+                    DataGridViewFare.Columns(4).HeaderText = "Fare OW"
+
+
+                End If
+
+            Else
+
+                If FareStr.FareD(i).RTfare <> 0 Then
+                    DataGridViewFare.Rows(i).Cells(4).Value = FareStr.FareD(i).RTfare
+                    DataGridViewFare.Columns(4).HeaderText = "Fare RT"
+                End If
+            End If
+
+            DataGridViewFare.Rows(i).Cells(6).Value = FareStr.FareD(i).FareName
+            DataGridViewFare.Rows(i).Cells(7).Value = FareStr.Curr
+            DataGridViewFare.Rows(i).Cells(8).Value = FareStr.FareD(i).FareMin
+            DataGridViewFare.Rows(i).Cells(9).Value = FareStr.FareD(i).FareMax
+            DataGridViewFare.Rows(i).Cells(10).Value = FareStr.FareD(i).BookingCode
+            ' Columns 11 and 12 take the fare's validity dates only if a flight date was not
+            ' already placed there above.
+            If Len(DataGridViewFare.Rows(i).Cells(11).Value) = 0 Then DataGridViewFare.Rows(i).Cells(11).Value = FareStr.FareD(i).FromDate
+            If Len(DataGridViewFare.Rows(i).Cells(12).Value) = 0 Then DataGridViewFare.Rows(i).Cells(12).Value = FareStr.FareD(i).ToDate
+
+            If CheckBoxOW.Checked Then
+                FareClasLine = "OW"
+            Else
+                FareClasLine = "RT"
+
+            End If
+
+
+            ' Taxes are looked up per row by from city, to city, airline and "OW"/"RT". A new
+            ' connection is opened and closed for each row.
+            If CheckBoxTax.Checked Then
+                DbaseConn = New ADODB.Connection
+
+                DbaseConn.Open("Driver={SQL Native Client};Server=203.0.113.10\SQLEXPRESS;Database=Bookings;Uid=sa;Pwd=<password>;")
+
+
+                Rs = New ADODB.Recordset
+
+                Rs.CursorLocation = adUseClient
+
+                TaxQ = "SELECT Fromm, Too, Air, Dato, Amount, Type, Route, Fuel FROM Tax WHERE (Fromm = ?) AND (Too = ?) AND (Air = ?) AND (Type = ?)"
+
+                TaxCmd = New ADODB.Command
+                TaxCmd.ActiveConnection = DbaseConn
+                TaxCmd.CommandText = TaxQ
+                TaxCmd.Parameters.Append(TaxCmd.CreateParameter("Fromm", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, FromCity.Text))
+                TaxCmd.Parameters.Append(TaxCmd.CreateParameter("Too", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ToCity.Text))
+                TaxCmd.Parameters.Append(TaxCmd.CreateParameter("Air", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, FareStr.FareD(i).Airline))
+                TaxCmd.Parameters.Append(TaxCmd.CreateParameter("Type", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, FareClasLine))
+
+                Rs.Open(TaxCmd, , adOpenStatic, adLockOptimistic)
+
+                ' With no matching tax record, columns 5 and 13 stay empty. If several records
+                ' match, only the first one is used.
+                If Rs.RecordCount > 0 Then
+
+                    ' This is reset for each row so a previous row's fuel amount is not added
+                    ' here.
+                    tax = 0.0
+
+                    ' Fuel is added only when the field has a value.
+                    If Rs.Fields("Fuel").ActualSize > 0 Then
+
+                        tax = Rs.Fields("Fuel").Value
+
+                    End If
+
+                    DataGridViewFare.Rows(i).Cells(5).Value = Rs.Fields("Amount").Value + tax
+                    If CheckBoxOW.Checked Then
+                        If FareStr.FareD(i).OWfare <> 0 Then
+                            ' Total = (fare + Amount + Fuel) × passengers. Example: (200 + 50 +
+                            ' 30) × 2 = 560.
+                            DataGridViewFare.Rows(i).Cells(13).Value = (FareStr.FareD(i).OWfare + (Rs.Fields("Amount").Value + tax)) * TextBoxNoOfPax.Text
+                        End If
+
+                    Else
+
+                        If FareStr.FareD(i).RTfare <> 0 Then
+                            DataGridViewFare.Rows(i).Cells(13).Value = (FareStr.FareD(i).RTfare + (Rs.Fields("Amount").Value + tax)) * TextBoxNoOfPax.Text
+                        End If
+                    End If
+                    ' A tax record dated 15 days ago or earlier is marked yellow.
+                    If Rs.Fields("dato").ActualSize > 0 Then
+                        If CDate(Rs.Fields("dato").Value).AddDays(15) > Now Then
+
+                        Else
+                            DataGridViewFare.Rows(i).Cells(5).Style.BackColor = Color.Yellow
+                        End If
+
+
+                    End If
+
+                Else
+
+                End If
+                Rs.Close()
+                Rs = Nothing
+
+                DbaseConn.Close()
+                DbaseConn = Nothing
+
+            End If
+
+        Next
+        ' The calendar highlights the span using date parts only.
+        If IsDate(TextBoxDepDate.Text) AndAlso IsDate(TextBoxReturnDate.Text) Then
+            Me.Calen.SelectionRange = New SelectionRange(New Date(CDate(TextBoxDepDate.Text).Year, _
+                       CDate(TextBoxDepDate.Text).Month, _
+                       CDate(TextBoxDepDate.Text).Day), New Date(CDate(TextBoxReturnDate.Text).Year, _
+                       CDate(TextBoxReturnDate.Text).Month, _
+                       CDate(TextBoxReturnDate.Text).Day))
+        End If
+        RufBA.TsB.Value = 0
+        RufBA.TsT.Text = "OK"
+
+        Me.Cursor = Cursors.Default
+
+
+
+    End Sub
+
+    Private Sub DataGridViewFare_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewFare.CellContentClick
+
+    End Sub
+
+    Private Sub DataGridViewFare_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewFare.CellContentDoubleClick
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Clicks work by column: 0 repeats the search for that airline, 14 opens the rules, and 15 or
+    ''' 16 copy a booking command.
+    ''' </summary>
+    Private Sub DataGridViewFare_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewFare.CellMouseClick
+        Dim msg As String
+        Dim RufBA As MDIParent1
+
+        ' On a header click RowIndex is -1, so this read throws and the exception is ignored. The
+        ' check below then leaves.
+        Try
+            TmpAir = DataGridViewFare.Rows(e.RowIndex).Cells(1).Value
+        Catch ex As Exception
+
+        End Try
+
+
+        If e.RowIndex = -1 Then
+
+            Exit Sub
+        End If
+
+
+
+
+        ' The selected row and the search fields are copied into the P* values before the column
+        ' actions below use them.
+        PFrCityCode = DataGridViewFare.Rows(e.RowIndex).Cells(2).Value
+        PToCityCode = DataGridViewFare.Rows(e.RowIndex).Cells(3).Value
+        PFrCityName = FromCityName.Text
+        PToCityName = ToCityName.Text
+        PFFareBasic = DataGridViewFare.Rows(e.RowIndex).Cells(6).Value
+        PFareClass = DataGridViewFare.Rows(e.RowIndex).Cells(10).Value
+        POutDate = TextBoxDepDate.Text
+
+        PReturnDate = TextBoxReturnDate.Text
+        PAirline = DataGridViewFare.Rows(e.RowIndex).Cells(1).Value
+
+        PAirlineName = AirlineName.Text
+        ' Re-entering getPrice with the row's airline narrows the list to that carrier.
+        If e.ColumnIndex = 0 Then
+            AirLineTxt.Text = DataGridViewFare.Rows(e.RowIndex).Cells(1).Value
+            getPrice()
+        End If
+        If e.ColumnIndex = 14 Then
+            RufBA = Me.MdiParent
+            ' This must be set before the dialog is shown.
+            ConnectTo = RufBA.ToolStripComboBoxOffice.Text
+            Me.Cursor = Cursors.WaitCursor
+
+            Rules.ShowDialog()
+            FromCity.Focus()
+
+            Me.Cursor = Cursors.Default
+
+        End If
+        If e.ColumnIndex = 15 Or e.ColumnIndex = 16 Then
+            msg = ""
+            Clipboard.Clear()
+
+            RufBA = Me.MdiParent
+
+            ' For AMADEUS, the availability screen stored in column 17 is copied as it is when
+            ' present. Otherwise a command is built, with the return date after "*".
+            If RufBA.ToolStripComboBoxCRS.Text = "AMADEUS" Then
+                If Len(DataGridViewFare.Rows(e.RowIndex).Cells(17).Value) > 0 Then
+                    msg = DataGridViewFare.Rows(e.RowIndex).Cells(17).Value
+                Else
+                    msg = "AN" & airDate(POutDate, 1) & PFrCityCode & PToCityCode & "/C" & PFareClass & "/A" & PAirline & "/B" & TextBoxNoOfPax.Text
+                    If IsDate(TextBoxReturnDate.Text) Then
+                        msg = msg & "*" & airDate(TextBoxReturnDate.Text, 1)
+                    End If
+
+                End If
+            ElseIf RufBA.ToolStripComboBoxCRS.Text = "SABRE" Then
+                ' The SABRE command puts the passenger count before the class, after "-".
+                msg = "1S" & airDate(POutDate, 1) & PFrCityCode & PToCityCode & "-" & TextBoxNoOfPax.Text & PFareClass & "/A" & PAirline & "/B"
+                If IsDate(TextBoxReturnDate.Text) Then
+                    msg = msg & "*" & airDate(TextBoxReturnDate.Text, 1)
+                End If
+            ElseIf RufBA.ToolStripComboBoxCRS.Text = "WORLDSPAN" Then
+                msg = "AN" & airDate(POutDate, 1) & PFrCityCode & PToCityCode & "/C" & PFareClass & "/A" & PAirline & "/B" & TextBoxNoOfPax.Text
+                If IsDate(TextBoxReturnDate.Text) Then
+                    msg = msg & "*" & airDate(TextBoxReturnDate.Text, 1)
+                End If
+
+            End If
+            Clipboard.SetText(msg)
+
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' "*" searches all airlines.
+    ''' </summary>
+    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
+        AirLineTxt.Text = "*"
+        getPrice()
+
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub TabPage6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage6.Click
+
+    End Sub
+
+
+    Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub TextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+    End Sub
+
+
+    Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+    End Sub
+
+    Private Sub TextBoxTktPnr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+End Class
