@@ -375,7 +375,7 @@ Partial Public Class Fares
             If CheckBoxTax.Checked Then
                 DbaseConn = New ADODB.Connection
 
-                DbaseConn.Open("Driver={SQL Native Client};Server=203.0.113.10\SQLEXPRESS;Database=Bookings;Uid=sa;Pwd=<password>;")
+                DbaseConn.Open(dbase2)
 
 
                 Rs = New ADODB.Recordset

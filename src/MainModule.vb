@@ -11,9 +11,9 @@ Module MainModule
     Public IsNew As Boolean = True
     Public InvNo As String = ""
     Public DbaseConn As Connection = New Connection
-    Public dbase As String = "Driver={SQL Native Client};Server=203.0.113.10\SQLEXPRESS;Database=BookingRule;Uid=sa;Pwd=<password>;"
-    Public dbase2 As String = "Driver={SQL Native Client};Server=203.0.113.10\SQLEXPRESS;Database=Bookings;Uid=sa;Pwd=<password>;"
-    Public dbaseDane As String = "Driver={SQL Native Client};Server=203.0.113.11\DaneSQLEXPRESS;Database=SuitCaseMain;Uid=sa;Pwd=<password>;"
+    Public dbase As String = My.Settings.BookingRule
+    Public dbase2 As String = My.Settings.Bookings
+    Public dbaseDane As String = My.Settings.SuitCaseMain
     Dim Rs As Recordset
     ''' <summary>
     ''' Module-level copies of the ADODB enum values.

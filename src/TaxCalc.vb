@@ -10,7 +10,7 @@ Public Class TaxCalc
         ' tmpTax must hold at least four ";"-separated fields: from, to, airline, trip type.
         TmpStr = Split(tmpTax, ";", , CompareMethod.Binary)
         DbaseConn = New ADODB.Connection
-        DbaseConn.Open("Driver={SQL Native Client};Server=203.0.113.10\SQLEXPRESS;Database=Bookings;Uid=<db-user>;Pwd=<db-password>;")
+        DbaseConn.Open(dbase2)
         Rs = New ADODB.Recordset
         ' A client-side cursor is needed for RecordCount to return the real row count.
         Rs.CursorLocation = adUseClient

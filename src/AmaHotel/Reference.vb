@@ -1253,6 +1253,9 @@ Namespace AmaHotel
     ''' DebuggerStepThrough makes the debugger step over these members. DesignerCategory("code")
     ''' opens the file in the code view.
     ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub CheckSessionStatusCompletedEventHandler(ByVal sender As Object, ByVal e As CheckSessionStatusCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1289,6 +1292,9 @@ Namespace AmaHotel
         End Property
     End Class
 
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub CurrencyRateCompletedEventHandler(ByVal sender As Object, ByVal e As CurrencyRateCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1316,6 +1322,9 @@ Namespace AmaHotel
         End Property
     End Class
 
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub HotelAvCompletedEventHandler(ByVal sender As Object, ByVal e As HotelAvCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1337,6 +1346,9 @@ Namespace AmaHotel
             End Get
         End Property
     End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub HotelDisplayPriceCompletedEventHandler(ByVal sender As Object, ByVal e As HotelDisplayPriceCompletedEventArgs)
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1360,6 +1372,9 @@ Namespace AmaHotel
         End Property
     End Class
 
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub CurrencyCalculatorCompletedEventHandler(ByVal sender As Object, ByVal e As CurrencyCalculatorCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1382,6 +1397,9 @@ Namespace AmaHotel
         End Property
     End Class
 
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub HotelDetailsCompletedEventHandler(ByVal sender As Object, ByVal e As HotelDetailsCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1403,6 +1421,9 @@ Namespace AmaHotel
             End Get
         End Property
     End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub BookHotelCompletedEventHandler(ByVal sender As Object, ByVal e As BookHotelCompletedEventArgs)
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1428,6 +1449,9 @@ Namespace AmaHotel
         End Property
     End Class
 
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub ReadHotelPnrCompletedEventHandler(ByVal sender As Object, ByVal e As ReadHotelPnrCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1449,6 +1473,9 @@ Namespace AmaHotel
             End Get
         End Property
     End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
+    Public Delegate Sub SavePicturesCompletedEventHandler(ByVal sender As Object, ByVal e As SavePicturesCompletedEventArgs)
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _

@@ -869,4 +869,48 @@ Namespace CCPay
         End Property
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://ssl.ditonlinebetalingssystem.dk/remote/payment")>  _
+    Public Enum TransactionStatus
+        
+        PAYMENT_UNDEFINED
+        
+        PAYMENT_NEW
+        
+        PAYMENT_CAPTURED
+        
+        PAYMENT_DELETED
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://ssl.ditonlinebetalingssystem.dk/remote/payment")>  _
+    Public Enum PayMode
+        
+        MODE_PRODUCTION
+        
+        MODE_TEST
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://ssl.ditonlinebetalingssystem.dk/remote/payment")>  _
+    Public Enum CardType
+        
+        ALL
+        
+        DANKORT
+        
+        VISA
+        
+        MASTERCARD
+        
+        MAESTRO
+        
+        AMERICAN_EXPRESS
+        
+        JCB
+    End Enum
+    
 End Namespace

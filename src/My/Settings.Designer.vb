@@ -105,6 +105,33 @@ Namespace My
                 Return CType(Me("AmadeusPrices_Worldspan_Worldspan"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Driver={SQL Native Client};Server=203.0.113.10\SQLEXPRESS;Database=BookingRule;Uid=sa;Pwd=<password>;")>  _
+        Public ReadOnly Property BookingRule() As String
+            Get
+                Return CType(Me("BookingRule"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Driver={SQL Native Client};Server=203.0.113.10\SQLEXPRESS;Database=Bookings;Uid=sa;Pwd=<password>;")>  _
+        Public ReadOnly Property Bookings() As String
+            Get
+                Return CType(Me("Bookings"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Driver={SQL Native Client};Server=203.0.113.11\DaneSQLEXPRESS;Database=SuitCaseMain;Uid=sa;Pwd=<password>;")>  _
+        Public ReadOnly Property SuitCaseMain() As String
+            Get
+                Return CType(Me("SuitCaseMain"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
