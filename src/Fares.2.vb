@@ -463,7 +463,7 @@ Partial Public Class Fares
 
     End Sub
 
-    Private Sub DataGridViewFare_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewFare.CellContentClick
+    Private Sub DataGridViewFare_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewFare.CellContentClick, DataGridViewHotel.CellContentClick, DataGridViewTicket.CellContentClick, DataGridBalance.CellContentClick
 
     End Sub
 
@@ -473,8 +473,8 @@ Partial Public Class Fares
 
 
     ''' <summary>
-    ''' Clicks work by column: 0 repeats the search for that airline, 14 opens the rules, and 15 or
-    ''' 16 copy a booking command.
+    ''' Clicks work by column: 0 repeats the search for that airline, 5 opens the tax calculator, 14
+    ''' opens the rules, and 15 or 16 copy a booking command.
     ''' </summary>
     Private Sub DataGridViewFare_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewFare.CellMouseClick
         Dim msg As String
@@ -515,6 +515,11 @@ Partial Public Class Fares
         If e.ColumnIndex = 0 Then
             AirLineTxt.Text = DataGridViewFare.Rows(e.RowIndex).Cells(1).Value
             getPrice()
+        End If
+        ' The tax calculator looks up the same Tax record as getPrice: from;to;airline;OW or RT.
+        If e.ColumnIndex = 5 Then
+            tmpTax = PFrCityCode & ";" & PToCityCode & ";" & PAirline & ";" & IIf(CheckBoxOW.Checked, "OW", "RT")
+            TaxCalc.ShowDialog()
         End If
         If e.ColumnIndex = 14 Then
             RufBA = Me.MdiParent
@@ -579,7 +584,7 @@ Partial Public Class Fares
 
     End Sub
 
-    Private Sub TabPage6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage6.Click
+    Private Sub TabPage6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage6.Click, TabPage1.Click, TabPage2.Click, TabPage3.Click, TabPage5.Click, TabPage7.Click
 
     End Sub
 
@@ -622,6 +627,347 @@ Partial Public Class Fares
 
     Private Sub TextBoxTktPnr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        getPrice()
+    End Sub
+
+    ''' <summary>
+    ''' Keys are upper-cased as in TaxCalc. Enter searches: hotels on the Hotels tab, the map for
+    ''' the map box and fares everywhere else.
+    ''' </summary>
+    Private Sub FromCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FromCity.KeyPress, ToCity.KeyPress, AirLineTxt.KeyPress, TextBoxDepDate.KeyPress, TextBoxReturnDate.KeyPress, HCity.KeyPress, TextBoxHarr.KeyPress, TextBoxHdep.KeyPress, TextBoxCityMap.KeyPress
+        e.KeyChar = UCase(e.KeyChar)
+        If e.KeyChar = vbCr Then
+            e.Handled = True
+            If sender Is TextBoxCityMap Then
+                Button17_Click(sender, e)
+            ElseIf sender.Parent Is TabPage5 Then
+                Button14_Click(sender, e)
+            Else
+                getPrice()
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A full three-letter code shows the city's name beside the box; anything else clears it.
+    ''' </summary>
+    Private Sub FromCity_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FromCity.TextChanged, ToCity.TextChanged, HCity.TextChanged, Button1.Click, Button2.Click
+        Dim CityBox As TextBox = FromCity
+        Dim NameBox As TextBox = FromCityName
+        If sender Is ToCity Or sender Is Button2 Then
+            CityBox = ToCity
+            NameBox = ToCityName
+        ElseIf sender Is HCity Then
+            CityBox = HCity
+            NameBox = HcityName
+        End If
+        If Len(CityBox.Text) = 3 Then
+            NameBox.Text = getCityFromCode(CityBox.Text)
+        Else
+            NameBox.Text = ""
+        End If
+    End Sub
+
+    Private Sub AirLineTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirLineTxt.TextChanged, Button3.Click
+        If Len(AirLineTxt.Text) = 2 Then
+            AirlineName.Text = getAirlineFromCode(AirLineTxt.Text)
+        Else
+            AirlineName.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each date box has its calendar: departure and return on Airfares, arrival and departure on
+    ''' Hotels.
+    ''' </summary>
+    Private Function CalendarOf(ByVal DateBox As TextBox) As MonthCalendar
+        If DateBox Is TextBoxDepDate Then Return MonthCalendarDep
+        If DateBox Is TextBoxReturnDate Then Return MonthCalendarReturn
+        If DateBox Is TextBoxHarr Then Return MonthCalendar2
+        Return MonthCalendar1
+    End Function
+
+    ''' <summary>
+    ''' A valid date typed moves the calendar to it.
+    ''' </summary>
+    Private Sub TextBoxDepDate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxDepDate.TextChanged, TextBoxReturnDate.TextChanged, TextBoxHarr.TextChanged, TextBoxHdep.TextChanged
+        If IsDate(sender.Text) Then
+            CalendarOf(sender).SetDate(CDate(sender.Text))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The first click shows the calendar; the next one writes its selected date into the box and
+    ''' hides it again.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, Button5.Click
+        Dim DateBox As TextBox = TextBoxDepDate
+        If sender Is Button5 Then DateBox = TextBoxReturnDate
+        Dim Cal As MonthCalendar = CalendarOf(DateBox)
+        If Cal.Visible Then
+            DateBox.Text = Format(Cal.SelectionStart, "short date")
+            Cal.Visible = False
+        Else
+            Cal.Visible = True
+            Cal.BringToFront()
+        End If
+    End Sub
+
+    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
+        TextBoxNoOfPax.Focus()
+    End Sub
+
+    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label10.Click
+        ComboBoxNoAva.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Converts the selected fare (column 4, in the currency of column 7) to local currency.
+    ''' </summary>
+    Private Sub ButtonValue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonValue.Click
+        Dim CurStr As AmaHotel.CurHeader
+        If DataGridViewFare.CurrentRow Is Nothing Then
+            MsgBox("Please select a fare first!")
+            Exit Sub
+        End If
+        CurStr = AHotel.CurrencyCalculator(DataGridViewFare.CurrentRow.Cells(7).Value, DataGridViewFare.CurrentRow.Cells(4).Value, True)
+        If Len(CurStr.ErrorMsg) > 0 Then
+            MsgBox(CurStr.ErrorMsg)
+        Else
+            MsgBox(CurStr.FCurrency & " " & CurStr.Famount & " = " & CurStr.LCurrency & " " & CurStr.LAmount)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Lists the hotels of the city for the stay. Empty fields stop the search as in getPrice, and
+    ''' then the previous rows stay.
+    ''' </summary>
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Dim HotelStr As AmaHotel.HotelHeader
+        Dim i As Integer
+
+        If HCity.Text = "" Then
+            MsgBox("Please enter a City!")
+            HCity.Focus()
+            Exit Sub
+        End If
+        If TextBoxHarr.Text = "" Then
+            MsgBox("Please enter an Arrival Date!")
+            TextBoxHarr.Focus()
+            Exit Sub
+        End If
+        If TextBoxHdep.Text = "" Then
+            MsgBox("Please enter a Departure Date!")
+            TextBoxHdep.Focus()
+            Exit Sub
+        End If
+
+        Me.Cursor = Cursors.WaitCursor
+        HotelStr = AHotel.HotelAv("", "", HCity.Text, airDate(TextBoxHarr.Text, 1), airDate(TextBoxHdep.Text, 1), ComboBox2.Text, ComboBoxHotelType.Text = "SGL")
+        Me.Cursor = Cursors.Default
+
+        If HotelStr.Hotels Is Nothing OrElse HotelStr.Hotels.Length = 0 Then
+            MsgBox("Sorry, no hotels available!")
+            Exit Sub
+        End If
+        DataGridViewHotel.Rows.Clear()
+        ' The code column holds chain code and hotel code together, e.g. "RDCPH001".
+        For i = 0 To HotelStr.Hotels.Length - 1
+            DataGridViewHotel.Rows.Add(HotelStr.Hotels(i).HotelName, HotelStr.Hotels(i).ChainCode & HotelStr.Hotels(i).HotelCode, HotelStr.Hotels(i).PriceFrom)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows the clicked hotel's prices for the stay. Chain codes are two letters.
+    ''' </summary>
+    Private Sub DataGridViewHotel_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewHotel.CellMouseClick
+        Dim PriceStr As AmaHotel.HotelPriceHeader
+        Dim HotelCode As String
+        Dim msg As String
+        Dim i As Integer
+
+        If e.RowIndex = -1 Then
+            Exit Sub
+        End If
+        HotelCode = DataGridViewHotel.Rows(e.RowIndex).Cells(1).Value
+        PriceStr = AHotel.HotelDisplayPrice("", "", "", airDate(TextBoxHarr.Text, 1), airDate(TextBoxHdep.Text, 1), Mid(HotelCode, 1, 2), Mid(HotelCode, 3), "", ComboBoxHotelType.Text = "SGL")
+        If PriceStr.ErrorCode <> "OK" Then
+            MsgBox(PriceStr.ErrorCode)
+            Exit Sub
+        End If
+        msg = PriceStr.HotelName
+        For i = 0 To PriceStr.HotelPriceDetail.Length - 1
+            msg = msg & nl & PriceStr.HotelPriceDetail(i).RoomType & ": " & PriceStr.HotelPriceDetail(i).PricePrRoom & " " & PriceStr.Currency
+        Next
+        MsgBox(msg)
+    End Sub
+
+    ''' <summary>
+    ''' Reads the PNR's TQTs into the ticket grid. Only the TQTs not yet issued go into the TQT
+    ''' lists.
+    ''' </summary>
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Dim TktStr As Amadeus.TicketHeader
+        Dim i As Integer
+
+        ' Only PNRs of 5 or 6 characters are read, as in ReportFrm.
+        If Len(TextBoxPNRTKT.Text) > 6 Or Len(TextBoxPNRTKT.Text) < 5 Then
+            MsgBox("Please enter a valid PNR!")
+            TextBoxPNRTKT.Focus()
+            Exit Sub
+        End If
+
+        Me.Cursor = Cursors.WaitCursor
+        TktStr = Amad.AmadeusTQT("", "", TextBoxPNRTKT.Text, CheckBoxLowestPrice.Checked, CheckBoxSaveTQT.Checked, IIf(CheckBoxGetFromIssueOffice.Checked, "DANE", ""))
+        Me.Cursor = Cursors.Default
+
+        If TktStr.ErrorCode <> "OK" Then
+            MsgBox(TktStr.ErrorCode)
+            Exit Sub
+        End If
+
+        DataGridViewTicket.Rows.Clear()
+        ComboBoxTQTNo.Items.Clear()
+        ComboBoxSelectTQT.Items.Clear()
+        ButtonIssue.Enabled = False
+        ' Amounts come per passenger, so the row total is (fare + extra) x passengers.
+        For i = 0 To TktStr.TqT.Length - 1
+            With TktStr.TqT(i)
+                DataGridViewTicket.Rows.Add(.TqTnr, .NoPax, .Paxname, .Cur, .FarePerPax, .TotalExtra, .totalFarePerPax * .NoPax, .SegmentNo, .VC)
+                If .Issued Then
+                    DataGridViewTicket.Rows(i).DefaultCellStyle.ForeColor = Color.Gray
+                Else
+                    ComboBoxTQTNo.Items.Add(.TqTnr)
+                    ComboBoxSelectTQT.Items.Add(.TqTnr)
+                End If
+            End With
+        Next
+        TextBoxTktTotal.Text = TktStr.TotalFareInclTax
+    End Sub
+
+    ''' <summary>
+    ''' Marks the clicked TQT. Issue is enabled only for a TQT that is not yet issued.
+    ''' </summary>
+    Private Sub DataGridViewTicket_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewTicket.CellMouseClick
+        If e.RowIndex = -1 Then
+            Exit Sub
+        End If
+        ComboBoxTQTNo.Text = DataGridViewTicket.Rows(e.RowIndex).Cells(0).Value
+        TextBoxSegments.Text = DataGridViewTicket.Rows(e.RowIndex).Cells(7).Value
+        TextBoxVC.Text = DataGridViewTicket.Rows(e.RowIndex).Cells(8).Value
+        ButtonIssue.Enabled = ComboBoxTQTNo.Items.Contains(DataGridViewTicket.Rows(e.RowIndex).Cells(0).Value)
+    End Sub
+
+    Private Sub ButtonIssue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonIssue.Click
+        Dim IssueStr As Amadeus.IssueTicketHeader
+
+        Me.Cursor = Cursors.WaitCursor
+        IssueStr = Amad.IssueTQT("", "", TextBoxPNRTKT.Text, ComboBoxTQTNo.Text, CheckBoxEticket.Checked, IIf(CheckBoxGetFromIssueOffice.Checked, "DANE", ""))
+        Me.Cursor = Cursors.Default
+
+        If IssueStr.ErrorCode = "OK" Then
+            MsgBox("TQT " & ComboBoxTQTNo.Text & " of PNR " & IssueStr.PNRNo & " issued. Total: " & IssueStr.TotalPrice)
+        Else
+            MsgBox(IssueStr.ErrorCode)
+        End If
+        Button11_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Nationality and destination are needed; residence and transit may be empty.
+    ''' </summary>
+    Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
+        Dim Visa As New Amadeus3150.Amadeus3150
+
+        If Natio.Text = "" Then
+            MsgBox("Please enter a Nationality!")
+            Natio.Focus()
+            Exit Sub
+        End If
+        If Desti.Text = "" Then
+            MsgBox("Please enter a Destination!")
+            Desti.Focus()
+            Exit Sub
+        End If
+
+        Me.Cursor = Cursors.WaitCursor
+        TextBoxInfo.Text = Join(Visa.TimaTic(Natio.Text, Resi.Text, Desti.Text, Transi.Text), vbCrLf)
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Lists the office's invoices with the same selection as the balance report: invoice number
+    ''' above 0 or exactly -1.
+    ''' </summary>
+    Private Sub TabPage4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage4.Click
+        Dim InvCmd As New ADODB.Command
+        Dim TotBal As Double = 0.0
+
+        DbaseConn = New ADODB.Connection
+        DbaseConn.Open(dbaseDane)
+        Rs = New ADODB.Recordset
+        Rs.CursorLocation = adUseClient
+        InvCmd.ActiveConnection = DbaseConn
+        InvCmd.CommandText = "SELECT InvDate, InvoiceNo, PNRNo, OrderNo, Type, PayDay, Amount, Total, Eticket FROM Invoice WHERE (CustomerNo = ?) AND ((InvoiceNo > 0) OR (InvoiceNo = -1)) ORDER BY InvoiceNo"
+        InvCmd.Parameters.Append(InvCmd.CreateParameter("CustomerNo", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, AMOfficeID))
+        Rs.Open(InvCmd, , adOpenStatic, adLockReadOnly)
+
+        DataGridBalance.Rows.Clear()
+        Do While Not Rs.EOF
+            DataGridBalance.Rows.Add(Rs.Fields("InvDate").Value, Rs.Fields("InvoiceNo").Value, Rs.Fields("PNRNo").Value, Rs.Fields("OrderNo").Value, Rs.Fields("Type").Value, Rs.Fields("PayDay").Value, Rs.Fields("Amount").Value, Rs.Fields("Total").Value, Nothing, Rs.Fields("Eticket").Value)
+            TotBal = TotBal + Rs.Fields("Total").Value
+            Rs.MoveNext()
+        Loop
+        Rs.Close()
+        Rs = Nothing
+        DbaseConn.Close()
+        DbaseConn = Nothing
+
+        AccCust.Text = AMOfficeID
+        TextBoxTotBal.Text = TotBal
+    End Sub
+
+    ''' <summary>
+    ''' The Print column prints the row's invoice and the T column its PNR's e-tickets, in the Print
+    ''' window.
+    ''' </summary>
+    Private Sub DataGridBalance_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridBalance.CellMouseClick
+        If e.RowIndex = -1 Or (e.ColumnIndex <> 8 And e.ColumnIndex <> 9) Then
+            Exit Sub
+        End If
+        ReportFrm.MdiParent = Me.MdiParent
+        ReportFrm.Show()
+        If e.ColumnIndex = 8 Then
+            ReportFrm.PrintInv(DataGridBalance.Rows(e.RowIndex).Cells(1).Value)
+        Else
+            ReportFrm.PrintETicket(DataGridBalance.Rows(e.RowIndex).Cells(2).Value)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the map of the box's cities at the address getPrice uses.
+    ''' </summary>
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        WebB.Navigate("http://www.faremap.example/MapFare.aspx?MapCity=" & CityToAirPort(TextBoxCityMap.Text))
+    End Sub
+
+    ''' <summary>
+    ''' The default is the tax calculator's last route, or else the search's From;To.
+    ''' </summary>
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        If Len(MapCityString) > 0 Then
+            TextBoxCityMap.Text = MapCityString
+        Else
+            TextBoxCityMap.Text = FromCity.Text & ";" & ToCity.Text
+        End If
+        Button17_Click(sender, e)
+    End Sub
+
+    Private Sub TextBoxCityMap_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxCityMap.TextChanged
+        Button17.Enabled = Len(TextBoxCityMap.Text) > 0
     End Sub
 
 End Class

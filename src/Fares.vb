@@ -172,8 +172,8 @@ Partial Public Class Fares
     ''' These are private fields without WithEvents, so no Handles clause in the form can bind to
     ''' events raised by these objects; whoever needs those events must wire them with AddHandler.
     ''' </summary>
-    Dim Amad As Amadeus.AirTax
-    Dim AHotel As AmaHotel.TelmeLioHotel
+    Dim Amad As New Amadeus.AirTax
+    Dim AHotel As New AmaHotel.TelmeLioHotel
     Dim FareStr As Amadeus.FareHeader
     ''' <summary>
     ''' One Recordset serves the whole form instance, so a query that reuses it has to Close the

@@ -132,6 +132,25 @@ Module MainModule
         End If
 
     End Function
+    Public Function getCityFromCode(ByVal CityCode As String) As String
+        Dim CityCmd As New ADODB.Command
+        DbaseConn = New ADODB.Connection
+        DbaseConn.Open(dbase2)
+        Rs = New ADODB.Recordset
+        Rs.CursorLocation = adUseClient
+        CityCmd.ActiveConnection = DbaseConn
+        CityCmd.CommandText = "SELECT CityCode, CityName FROM Cities WHERE (CityCode = ?)"
+        CityCmd.Parameters.Append(CityCmd.CreateParameter("CityCode", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, CityCode))
+        Rs.Open(CityCmd, , adOpenStatic, adLockOptimistic)
+        ' Returns "" unless exactly one city matches.
+        If Rs.RecordCount = 1 Then
+            getCityFromCode = Rs.Fields("CityName").Value
+        Else
+            getCityFromCode = ""
+        End If
+        Rs.Close()
+        DbaseConn.Close()
+    End Function
     Public Function CityToAirPort(ByVal CityString As String) As String
         ' Uppercased first so lowercase codes match. Replace changes every occurrence anywhere in
         ' the string.
