@@ -24,7 +24,7 @@ Public Class Rules
         ' filled.
         If Not NoteStr.ErrorCode = "OK" Then
             MsgBox(NoteStr.ErrorCode)
-            Me.Dispose(True)
+            Me.Close()
             Exit Sub
         End If
 
@@ -57,6 +57,6 @@ Public Class Rules
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExit.Click
-        Me.Dispose(True)
+        Me.Close()
     End Sub
 End Class
