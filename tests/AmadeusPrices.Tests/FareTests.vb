@@ -4,11 +4,11 @@ Imports System.Globalization
 ' stand-in (stubs/FareServices/data/fares.csv: CPH-FRA holds eight fares valid until 2099).
 <Collection("App")>
 Public Class FareTests
-    ReadOnly Dep As Date = Today.AddDays(30), Ret As Date = Today.AddDays(37)
+    Shared ReadOnly Dep As Date = Today.AddDays(30), Ret As Date = Today.AddDays(37)
     ReadOnly AllFares As String() = {"YOWLH", "TPX3M", "KYOUTH", "CFLEXLH", "VSAVER", "BFLEX", "CPLUS", "SOWOS"}
 
     ' A round trip CPH-FRA for two, searched with Button6 by a registered office.
-    Function Search(Optional ow As Boolean = False, Optional business As Boolean = False, Optional airline As String = "", Optional office As String = "TEST") As Fares
+    Shared Function Search(Optional ow As Boolean = False, Optional business As Boolean = False, Optional airline As String = "", Optional office As String = "TEST") As Fares
         Dim f = Ui.Fares()
         AMOfficeID = office
         f.FromCity.Text = "CPH" : f.ToCity.Text = "FRA" : f.AirLineTxt.Text = airline

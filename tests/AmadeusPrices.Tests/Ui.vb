@@ -83,11 +83,11 @@ Module Ui
         Return m
     End Function
 
-    ' The Fares child of one main window shared by the tests, on its Airfares tab.
-    Function Fares() As Fares
+    ' The Fares child of one main window shared by the tests, on the given tab (Airfares first).
+    Function Fares(Optional tab As Integer = 0) As Fares
         If MainWindow Is Nothing Then MainWindow = Start()
         Dim f = MainWindow.MdiChildren.OfType(Of Fares).First()
-        f.TabControl1.SelectedIndex = 0
+        f.TabControl1.SelectedIndex = tab
         Return f
     End Function
 
@@ -97,9 +97,21 @@ Module Ui
             {New DataGridViewCellMouseEventArgs(col, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
     End Sub
 
-    ' Runs one statement with ? parameters on the Bookings database.
+    ' Fires a key typed into the control and gives the key as its handlers left it.
+    Function Press(c As Control, key As Char) As Char
+        Dim e As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        Return e.KeyChar
+    End Function
+
+    ' Fires a click on a control that has no PerformClick, such as a tab page.
+    Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ' Runs one statement with ? parameters on the Bookings database, or on SuitCaseMain for Invoice.
     Sub Sql(text As String, ParamArray values() As Object)
-        Using c As New OdbcConnection(dbase2), cmd As New OdbcCommand(text, c)
+        Using c As New OdbcConnection(If(text.Contains("Invoice"), dbaseDane, dbase2)), cmd As New OdbcCommand(text, c)
             For Each v In values
                 cmd.Parameters.AddWithValue("", v)
             Next
