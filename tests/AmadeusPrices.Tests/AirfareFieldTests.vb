@@ -13,6 +13,16 @@ Public Class AirfareFieldTests
                End Sub)
     End Sub
 
+    <Fact> Sub F9InTheMainWindowSearches()
+        Ui.Run(Sub()
+                   Dim f = FareTests.Search()
+                   f.DataGridViewFare.Rows.Clear()
+                   f.Activate()
+                   GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.MdiParent, {New KeyEventArgs(Keys.F9)})
+                   Assert.Equal(8, f.DataGridViewFare.Rows.Count)
+               End Sub)
+    End Sub
+
     <Fact> Sub CityAndAirlineNamesFollowTheCodes()
         Ui.Sql("INSERT INTO Cities (CityCode, CityName) VALUES (?, ?)", "ZZC", "Test City")
         Ui.Sql("INSERT INTO Carriers (IATACode, CarrierName) VALUES (?, ?)", "Z7", "Seven Air")

@@ -63,6 +63,16 @@ Public Class FareTests
                End Sub)
     End Sub
 
+    <Fact> Sub UnknownCityPairShowsTheServicesErrorAndKeepsTheGrid()
+        Ui.Run(Sub()
+                   Dim f = Search()
+                   f.ToCity.Text = "XXX"
+                   f.Button6.PerformClick()
+                   Assert.Equal({"NO FARES FOUND FOR CPH-XXX"}, Ui.Messages)
+                   Assert.Equal(AllFares, Column(f, 6))
+               End Sub)
+    End Sub
+
     <Fact> Sub ModifiersReachTheStandIn()
         Ui.Run(Sub()
                    Assert.Equal({"YOWLH", "CFLEXLH", "BFLEX", "CPLUS", "SOWOS"}, Column(Search(ow:=True), 6))
@@ -82,9 +92,13 @@ Public Class FareTests
                                          Assert.Equal("LUFTHANSA ECONOMY SAVER RETURN FARE", seen.TextBoxNote.Text)
                                          Assert.Equal("CHANGES DKK 375 PER DIRECTION" & vbCrLf & "NON-REFUNDABLE", seen.TextBoxPen.Text)
                                          Assert.Equal("AIRLINE :LUFTHANSA", seen.LabelAir.Text)
+                                         seen.ButtonExit.PerformClick()
                                      End Sub
-                       Ui.ClickCell(Search().DataGridViewFare, 14, 1)
+                       Dim f = Search()
+                       Ui.ClickCell(f.DataGridViewFare, 14, 1)
                        Assert.NotNull(seen)
+                       ' Exit leaves the windows under the dialog usable.
+                       Assert.True(f.MdiParent.Enabled And f.Button6.CanSelect)
                    End Sub)
         Finally
             Ui.Sql("DELETE FROM Carriers WHERE IATACode = ?", "LH")
