@@ -107,8 +107,8 @@ Partial Public Class Fares
         End If
         RufBA.TsT.Text = "Please Wait!"
         Me.Text = "Fares from " & FromCity.Text & " to " & ToCity.Text & " | Departure " & TextBoxDepDate.Text
-        WebB.Navigate("http://www.faremap.example/MapFare.aspx?MapCity=" & CityToAirPort(FromCity.Text & ";" & ToCity.Text))
         Me.TextBoxCityMap.Text = CityToAirPort(FromCity.Text & ";" & ToCity.Text)
+        Button17_Click(Me, EventArgs.Empty)
         If CheckBoxOW.Checked Then
             Me.Text = Me.Text & " | OW fare"
 
@@ -948,7 +948,7 @@ Partial Public Class Fares
     End Sub
 
     ''' <summary>
-    ''' Shows the map of the box's cities at the address getPrice uses.
+    ''' Shows the map of the box's cities; getPrice shows its From and To here too.
     ''' </summary>
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         WebB.Navigate("http://www.faremap.example/MapFare.aspx?MapCity=" & CityToAirPort(TextBoxCityMap.Text))
