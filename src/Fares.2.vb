@@ -511,10 +511,11 @@ Partial Public Class Fares
         PAirline = DataGridViewFare.Rows(e.RowIndex).Cells(1).Value
 
         PAirlineName = AirlineName.Text
-        ' Re-entering getPrice with the row's airline narrows the list to that carrier.
+        ' Re-entering getPrice with the row's airline narrows the list to that carrier, once the
+        ' grid is done with the click (the list it refills may no longer hold the clicked row).
         If e.ColumnIndex = 0 Then
             AirLineTxt.Text = DataGridViewFare.Rows(e.RowIndex).Cells(1).Value
-            getPrice()
+            BeginInvoke(New MethodInvoker(AddressOf getPrice))
         End If
         ' The tax calculator looks up the same Tax record as getPrice: from;to;airline;OW or RT.
         If e.ColumnIndex = 5 Then
@@ -691,11 +692,13 @@ Partial Public Class Fares
     End Function
 
     ''' <summary>
-    ''' A valid date typed moves the calendar to it.
+    ''' A valid date typed moves the calendar to it, where the calendar holds that date (while a
+    ''' year is typed, the date may lie before its MinDate).
     ''' </summary>
     Private Sub TextBoxDepDate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxDepDate.TextChanged, TextBoxReturnDate.TextChanged, TextBoxHarr.TextChanged, TextBoxHdep.TextChanged
-        If IsDate(sender.Text) Then
-            CalendarOf(sender).SetDate(CDate(sender.Text))
+        Dim Cal As MonthCalendar = CalendarOf(sender)
+        If IsDate(sender.Text) AndAlso CDate(sender.Text) >= Cal.MinDate AndAlso CDate(sender.Text) <= Cal.MaxDate Then
+            Cal.SetDate(CDate(sender.Text))
         End If
     End Sub
 
@@ -940,6 +943,7 @@ Partial Public Class Fares
         End If
         ReportFrm.MdiParent = Me.MdiParent
         ReportFrm.Show()
+        ReportFrm.Activate()
         If e.ColumnIndex = 8 Then
             ReportFrm.PrintInv(DataGridBalance.Rows(e.RowIndex).Cells(1).Value)
         Else

@@ -81,14 +81,15 @@ Module FareServices
         Return Math.Round(amount * Rate(fromCur) / Rate(toCur), 2)
     End Function
 
-    ' A ddMMM date as the next such day on or after the given day (today by default).
+    ' A ddMMM date as the next such day on or after the given day (today by default); Nothing
+    ' for a date that does not read.
     Function AirDay(s As String, Optional from As Date = Nothing) As Date
         If from = Nothing Then from = Today
         Dim d As Date
         For y = from.Year To from.Year + 4
             If Date.TryParseExact(s & y, "ddMMMyyyy", Inv, DateTimeStyles.None, d) AndAlso d >= from Then Return d
         Next
-        Throw New ArgumentException("INVALID DATE " & s)
+        Return Nothing
     End Function
 
     Function Iso(d As Date) As String
@@ -96,17 +97,18 @@ Module FareServices
     End Function
 
     Function FareDisplay() As XElement
-        Dim fromC = P("FromCity"), toC = P("ToCity"), out = AirDay(P("OutDate"))
-        Dim back = If(P("ReturnDate") = "", "", Iso(AirDay(P("ReturnDate"), out)))
+        Dim fromC = P("FromCity"), toC = P("ToCity"), out = AirDay(P("OutDate")), ret = If(P("ReturnDate") = "", out, AirDay(P("ReturnDate"), out))
+        If out = Nothing OrElse ret = Nothing Then Return NoFares("INVALID DATE " & P("OutDate") & " " & P("ReturnDate"))
+        Dim back = If(P("ReturnDate") = "", "", Iso(ret))
         Dim fares = Csv("fares").Where(Function(r) r("From") = fromC AndAlso r("To") = toC AndAlso Date.Parse(r("ValidFrom"), Inv) <= out AndAlso out <= Date.Parse(r("ValidTo"), Inv)).ToList()
         For Each m In P("Modifiers").Split("/"c)
             If m = "KC" Then fares = fares.Where(Function(r) r("Cabin") = "C").ToList()
             If m = "IO" Then fares = fares.Where(Function(r) Val(r("OW")) > 0).ToList()
             If m Like "A??" Then fares = fares.Where(Function(r) r("Airline") = m.Substring(1)).ToList()
         Next
-        If fares.Count = 0 Then Return <f:FareDisplayResult><f:NoOfFares>0</f:NoOfFares><f:ErrorCode><%= "NO FARES FOUND FOR " & fromC & "-" & toC %></f:ErrorCode></f:FareDisplayResult>
+        If fares.Count = 0 Then Return NoFares("NO FARES FOUND FOR " & fromC & "-" & toC)
         Dim cur = If(P("Currency") = "", fares(0)("Curr"), P("Currency"))
-        If Rate(cur) = 0 Then Return <f:FareDisplayResult><f:NoOfFares>0</f:NoOfFares><f:ErrorCode><%= "UNKNOWN CURRENCY " & cur %></f:ErrorCode></f:FareDisplayResult>
+        If Rate(cur) = 0 Then Return NoFares("UNKNOWN CURRENCY " & cur)
         Dim ava = P("CheckAva") = "true", pax = Val(P("NoPax"))
         Return <f:FareDisplayResult>
                    <f:NoOfFares><%= fares.Count %></f:NoOfFares>
@@ -133,6 +135,10 @@ Module FareServices
                            <f:VC><%= r("Airline") %></f:VC>
                        </f:FareDetails>) %></f:FareD>
                </f:FareDisplayResult>
+    End Function
+
+    Function NoFares(err As String) As XElement
+        Return <f:FareDisplayResult><f:NoOfFares>0</f:NoOfFares><f:ErrorCode><%= err %></f:ErrorCode></f:FareDisplayResult>
     End Function
 
     Function NoteDisplay() As XElement
@@ -204,14 +210,15 @@ Module FareServices
                </f:IssueTQTResult>
     End Function
 
+    ' Nights from DateIn to DateOut, at least one; 0 when a date does not read.
     Function Nights() As Integer
-        Dim dIn = AirDay(P("DateIn"))
-        Return Math.Max(1, (AirDay(P("DateOut"), dIn) - dIn).Days)
+        Dim dIn = AirDay(P("DateIn")), dOut = AirDay(P("DateOut"), dIn)
+        Return If(dIn = Nothing OrElse dOut = Nothing, 0, Math.Max(1, (dOut - dIn).Days))
     End Function
 
     Function HotelAv() As XElement
         Dim n = Nights(), room = If(P("RoomSGL") = "true", "PriceSGL", "PriceDBL"), loc = P("Location")
-        Dim hotels = Csv("hotels").Where(Function(r) r("City") = P("City") AndAlso (loc = "ALL" OrElse loc = "" OrElse r("Area") = loc)).ToList()
+        Dim hotels = Csv("hotels").Where(Function(r) n > 0 AndAlso r("City") = P("City") AndAlso (loc = "ALL" OrElse loc = "" OrElse r("Area") = loc)).ToList()
         Return <t:HotelAvResult>
                    <h:NoOfHotels><%= hotels.Count %></h:NoOfHotels>
                    <h:Hotels><%= hotels.Select(Function(r, i) _
@@ -230,7 +237,8 @@ Module FareServices
 
     Function HotelDisplayPrice() As XElement
         Dim n = Nights(), hotel = Csv("hotels").FirstOrDefault(Function(r) r("ChainCode") = P("ChainCode") AndAlso r("HotelCode") = P("HotelCode"))
-        If hotel Is Nothing Then Return <t:HotelDisplayPriceResult><h:NoOfPrices>0</h:NoOfPrices><h:ErrorCode><%= "HOTEL NOT FOUND " & P("ChainCode") & P("HotelCode") %></h:ErrorCode></t:HotelDisplayPriceResult>
+        Dim err = If(n = 0, "INVALID DATE " & P("DateIn") & " " & P("DateOut"), If(hotel Is Nothing, "HOTEL NOT FOUND " & P("ChainCode") & P("HotelCode"), ""))
+        If err <> "" Then Return <t:HotelDisplayPriceResult><h:NoOfPrices>0</h:NoOfPrices><h:ErrorCode><%= err %></h:ErrorCode></t:HotelDisplayPriceResult>
         Dim cur = If(Rate(P("HotelCurrency")) = 0, hotel("Currency"), P("HotelCurrency"))
         Dim rooms = {"SGL", "DBL", "TBL"}.Where(Function(x) Val(hotel("Price" & x)) > 0).ToList()
         Return <t:HotelDisplayPriceResult>

@@ -20,7 +20,9 @@ Public Class AccountTests
                        Assert.Equal({"TST01", "150"}, {f.AccCust.Text, f.TextBoxTotBal.Text})
                        Ui.ClickCell(f.DataGridBalance, 8, 1)
                        Assert.EndsWith("{Invoice.Invoiceno} = 5", Print.CRW.Text)
+                       f.Activate()
                        Ui.ClickCell(f.DataGridBalance, 9, 0)
+                       Assert.Same(Print, f.MdiParent.ActiveMdiChild)
                        Assert.EndsWith("{Ticket.PNRno} = 'FGHIJ' and {Ticket.Type} = 'E'", Print.CRW.Text)
                    End Sub)
         Finally

@@ -55,7 +55,11 @@ Public Class AirfareFieldTests
                    f.Button4.PerformClick()
                    Assert.Equal(d.ToShortDateString, f.TextBoxDepDate.Text)
                    Assert.False(f.MonthCalendarDep.Visible)
-                   f.TextBoxReturnDate.Text = d.AddDays(3).ToShortDateString
+                   ' Typed key by key, the box holds years such as 202 on the way.
+                   Dim typed = d.AddDays(3).ToShortDateString
+                   For i = 1 To typed.Length
+                       f.TextBoxReturnDate.Text = typed.Substring(0, i)
+                   Next
                    Assert.Equal(d.AddDays(3), f.MonthCalendarReturn.SelectionStart)
                End Sub)
     End Sub

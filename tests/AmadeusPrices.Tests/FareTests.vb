@@ -73,6 +73,25 @@ Public Class FareTests
                End Sub)
     End Sub
 
+    <Fact> Sub MistypedDateShowsTheServicesError()
+        Ui.Run(Sub()
+                   Dim f = Search()
+                   f.TextBoxDepDate.Text = "xx" : f.TextBoxReturnDate.Text = ""
+                   f.Button6.PerformClick()
+                   Assert.Equal({"Date error!", "INVALID DATE  "}, Ui.Messages)
+                   Assert.Equal(AllFares, Column(f, 6))
+               End Sub)
+    End Sub
+
+    <Fact> Sub AirlineColumnNarrowsTheListToThatAirline()
+        Ui.Run(Sub()
+                   Dim f = Search()
+                   Ui.ClickCell(f.DataGridViewFare, 0, 6)
+                   Application.DoEvents()
+                   Assert.Equal({"VSAVER", "BFLEX", "CPLUS"}, Column(f, 6))
+               End Sub)
+    End Sub
+
     <Fact> Sub ModifiersReachTheStandIn()
         Ui.Run(Sub()
                    Assert.Equal({"YOWLH", "CFLEXLH", "BFLEX", "CPLUS", "SOWOS"}, Column(Search(ow:=True), 6))

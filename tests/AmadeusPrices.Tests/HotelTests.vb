@@ -34,6 +34,16 @@ Public Class HotelTests
                End Sub)
     End Sub
 
+    <Fact> Sub MistypedDateFindsNoHotelsAndNoPrices()
+        Ui.Run(Sub()
+                   Dim f = Search("FRA")
+                   f.TextBoxHarr.Text = "31/01/27"
+                   f.Button14.PerformClick()
+                   Ui.ClickCell(f.DataGridViewHotel, 0, 0)
+                   Assert.Equal({"Date error!", "Sorry, no hotels available!", "Date error!", "INVALID DATE  " & Today.AddDays(33).ToString("ddMMM", Globalization.CultureInfo.InvariantCulture).ToUpper}, Ui.Messages)
+               End Sub)
+    End Sub
+
     <Fact> Sub RowClickShowsTheHotelsPrices()
         Ui.Run(Sub()
                    Ui.ClickCell(Search("FRA").DataGridViewHotel, 0, 2)

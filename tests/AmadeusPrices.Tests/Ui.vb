@@ -91,10 +91,11 @@ Module Ui
         Return f
     End Function
 
-    ' Fires a cell click of the grid as the mouse would.
+    ' Clicks the middle of the cell as the mouse does, through the grid's own click handling.
     Sub ClickCell(grid As DataGridView, col As Integer, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid,
-            {New DataGridViewCellMouseEventArgs(col, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+        Dim r = grid.GetCellDisplayRectangle(col, row, False)
+        GetType(DataGridView).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid,
+            {New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
     End Sub
 
     ' Fires a key typed into the control and gives the key as its handlers left it.
