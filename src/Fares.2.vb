@@ -73,7 +73,7 @@ Partial Public Class Fares
         If Len(TextBoxReturnDate.Text) > 0 Then
             If IsDate(TextBoxReturnDate.Text) Then
 
-                If CDate(TextBoxDepDate.Text) > CDate(TextBoxReturnDate.Text) Then
+                If IsDate(TextBoxDepDate.Text) AndAlso CDate(TextBoxDepDate.Text) > CDate(TextBoxReturnDate.Text) Then
                     MsgBox("Return Date must be after Departure Date!")
                     TextBoxDepDate.Focus()
                     Exit Sub
@@ -268,7 +268,7 @@ Partial Public Class Fares
                         ' that date replaces the fare date in the cell and is shown in red on
                         ' light green.
                         If FareStr.FareD(i).FlightOut <> Nothing Then
-                            If CDate(FareStr.FareD(i).FlightOut) <> CDate(TextBoxDepDate.Text) AndAlso IsDate(TextBoxDepDate.Text) Then
+                            If IsDate(TextBoxDepDate.Text) AndAlso CDate(FareStr.FareD(i).FlightOut) <> CDate(TextBoxDepDate.Text) Then
                                 DataGridViewFare.Rows(i).Cells(11).Value = FareStr.FareD(i).FlightOut
 
                                 DataGridViewFare.Rows(i).Cells(11).Style.BackColor = Color.LightGreen
@@ -277,7 +277,7 @@ Partial Public Class Fares
                         End If
 
                         If FareStr.FareD(i).FlightReturn <> Nothing Then
-                            If CDate(FareStr.FareD(i).FlightReturn) <> CDate(TextBoxReturnDate.Text) AndAlso IsDate(TextBoxReturnDate.Text) Then
+                            If IsDate(TextBoxReturnDate.Text) AndAlso CDate(FareStr.FareD(i).FlightReturn) <> CDate(TextBoxReturnDate.Text) Then
                                 DataGridViewFare.Rows(i).Cells(12).Value = FareStr.FareD(i).FlightReturn
                                 DataGridViewFare.Rows(i).Cells(12).Style.BackColor = Color.LightGreen
                                 DataGridViewFare.Rows(i).Cells(12).Style.ForeColor = Color.Red

@@ -130,7 +130,8 @@ Module MainModule
         Else
             getAirlineFromCode = ""
         End If
-
+        Rs.Close()
+        DbaseConn.Close()
     End Function
     Public Function getCityFromCode(ByVal CityCode As String) As String
         Dim CityCmd As New ADODB.Command

@@ -9,7 +9,7 @@ Public Class ReportFrm
             Me.balance1.Load()
             Me.invoice1.Load()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

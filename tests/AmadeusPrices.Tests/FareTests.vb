@@ -80,6 +80,10 @@ Public Class FareTests
                    f.Button6.PerformClick()
                    Assert.Equal({"Date error!", "INVALID DATE  "}, Ui.Messages)
                    Assert.Equal(AllFares, Column(f, 6))
+                   Ui.Messages.Clear()
+                   f.TextBoxReturnDate.Text = Ret.ToShortDateString
+                   f.Button6.PerformClick()
+                   Assert.Equal({"Date error!", "INVALID DATE  " & airDate(Ret.ToShortDateString, 1)}, Ui.Messages)
                End Sub)
     End Sub
 
