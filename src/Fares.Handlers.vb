@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Partial Public Class Fares
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,59 @@
 Partial Class Fares
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents CheckBoxPublich As System.Windows.Forms.CheckBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxBussines As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxOW As System.Windows.Forms.CheckBox
+    Friend WithEvents MonthCalendarReturn As System.Windows.Forms.MonthCalendar
+    Friend WithEvents MonthCalendarDep As System.Windows.Forms.MonthCalendar
+    Friend WithEvents DataGridViewFare As System.Windows.Forms.DataGridView
+    Friend WithEvents AirlineName As System.Windows.Forms.TextBox
+    Friend WithEvents ToCityName As System.Windows.Forms.TextBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxReturnDate As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents FromCityName As System.Windows.Forms.TextBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxDepDate As System.Windows.Forms.TextBox
+    Friend WithEvents AirLineTxt As System.Windows.Forms.TextBox
+    Friend WithEvents ToCity As System.Windows.Forms.TextBox
+    Friend WithEvents FromCity As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents TextBoxInfo As System.Windows.Forms.TextBox
+    Friend WithEvents Natio As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Transi As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Resi As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Desti As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents DataGridBalance As System.Windows.Forms.DataGridView
+    Friend WithEvents AccCust As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents CreditMaxT As System.Windows.Forms.TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents CheckBoxTax As System.Windows.Forms.CheckBox
     Friend WithEvents Label34 As System.Windows.Forms.Label
