@@ -14,16 +14,16 @@ Partial Public Class Fares
 
         TmpAir = ""
 
-        Dim ReBo As Boolean
+        Dim GreyRow As Boolean
         Dim i As Integer
 
-        Dim RufBA As MDIParent1
+        Dim MainForm As MDIParent1
 
         Dim Offices As String
         Dim Curr As String
         Dim tax As Double
         Dim StrQ As String
-        Dim FareClasLine As String
+        Dim TripType As String
         Dim TaxQ As String
         Dim TaxCmd As ADODB.Command
 
@@ -93,18 +93,18 @@ Partial Public Class Fares
 
         Me.Cursor = Cursors.WaitCursor
 
-        RufBA = Me.MdiParent
+        MainForm = Me.MdiParent
 
-        RufBA.TsB.Value = 10
+        MainForm.TsB.Value = 10
 
         ' "DEFAULT" sends an empty currency to FareDisplay.
-        If RufBA.ToolStripComboBoxCUR.Text = "DEFAULT" Then
+        If MainForm.ToolStripComboBoxCUR.Text = "DEFAULT" Then
             Curr = ""
         Else
-            Curr = RufBA.ToolStripComboBoxCUR.Text
+            Curr = MainForm.ToolStripComboBoxCUR.Text
 
         End If
-        RufBA.TsT.Text = "Please Wait!"
+        MainForm.TsT.Text = "Please Wait!"
         Me.Text = "Fares from " & FromCity.Text & " to " & ToCity.Text & " | Departure " & TextBoxDepDate.Text
         Me.TextBoxCityMap.Text = CityToAirPort(FromCity.Text & ";" & ToCity.Text)
         Button17_Click(Me, EventArgs.Empty)
@@ -123,10 +123,10 @@ Partial Public Class Fares
 
         ' Only these two office names are passed through. Any other selection sends an empty
         ' office.
-        If RufBA.ToolStripComboBoxOffice.Text = "OBSAVIO" Then
+        If MainForm.ToolStripComboBoxOffice.Text = "OBSAVIO" Then
 
             Offices = "OBSAVIO"
-        ElseIf RufBA.ToolStripComboBoxOffice.Text = "DANE" Then
+        ElseIf MainForm.ToolStripComboBoxOffice.Text = "DANE" Then
 
             Offices = "DANE"
 
@@ -135,7 +135,7 @@ Partial Public Class Fares
             Offices = ""
         End If
 
-        RufBA.TsB.Value = 20
+        MainForm.TsB.Value = 20
 
         ' A blank airline or "*" searches all airlines. Example: airline LH with Business and OW
         ' checked gives "ALH/R,UP/KC/IO".
@@ -171,7 +171,7 @@ Partial Public Class Fares
             End If
         End If
 
-        RufBA.TsB.Value = 50
+        MainForm.TsB.Value = 50
         ' A round trip without a usable return date (under 5 characters) cannot have availability
         ' checked, so the option is switched off.
         If CheckBoxOW.Checked = False Then
@@ -214,7 +214,7 @@ Partial Public Class Fares
         If FareStr.ErrorCode <> "OK" Then
 
             MsgBox(FareStr.ErrorCode)
-            RufBA.TsB.Value = 0
+            MainForm.TsB.Value = 0
             Me.Cursor = Cursors.Default
 
 
@@ -223,7 +223,7 @@ Partial Public Class Fares
 
         DataGridViewFare.Rows.Clear()
 
-        RufBA.TsB.Value = 60
+        MainForm.TsB.Value = 60
 
         ' Any exception while setting the row count is reported as "no fares", for example a
         ' negative count.
@@ -233,26 +233,26 @@ Partial Public Class Fares
         Catch ex As Exception
             MsgBox("Sorry, no fares available!")
             Me.Cursor = Cursors.Default
-            RufBA.TsB.Value = 0
-            RufBA.TsT.Text = "OK"
+            MainForm.TsB.Value = 0
+            MainForm.TsT.Text = "OK"
 
             Exit Sub
         End Try
         ' Rows alternate between light grey and white, starting with grey. The fare-name colours
         ' below overwrite this.
-        ReBo = True
+        GreyRow = True
         tax = 0.0
-        RufBA.TsB.Value = 70
+        MainForm.TsB.Value = 70
         For i = 0 To FareStr.NoOfFares - 1
 
-            If ReBo = True Then
+            If GreyRow = True Then
                 DataGridViewFare.Rows(i).DefaultCellStyle.BackColor = Color.FromArgb(250, 250, 250)
-                ReBo = False
+                GreyRow = False
 
             Else
                 DataGridViewFare.Rows(i).DefaultCellStyle.BackColor = Color.White
 
-                ReBo = True
+                GreyRow = True
 
             End If
 
@@ -362,9 +362,9 @@ Partial Public Class Fares
             If Len(DataGridViewFare.Rows(i).Cells(12).Value) = 0 Then DataGridViewFare.Rows(i).Cells(12).Value = FareStr.FareD(i).ToDate
 
             If CheckBoxOW.Checked Then
-                FareClasLine = "OW"
+                TripType = "OW"
             Else
-                FareClasLine = "RT"
+                TripType = "RT"
 
             End If
 
@@ -389,7 +389,7 @@ Partial Public Class Fares
                 TaxCmd.Parameters.Append(TaxCmd.CreateParameter("Fromm", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, FromCity.Text))
                 TaxCmd.Parameters.Append(TaxCmd.CreateParameter("Too", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, ToCity.Text))
                 TaxCmd.Parameters.Append(TaxCmd.CreateParameter("Air", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, FareStr.FareD(i).Airline))
-                TaxCmd.Parameters.Append(TaxCmd.CreateParameter("Type", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, FareClasLine))
+                TaxCmd.Parameters.Append(TaxCmd.CreateParameter("Type", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, TripType))
 
                 Rs.Open(TaxCmd, , adOpenStatic, adLockOptimistic)
 
@@ -453,8 +453,8 @@ Partial Public Class Fares
                        CDate(TextBoxReturnDate.Text).Month, _
                        CDate(TextBoxReturnDate.Text).Day))
         End If
-        RufBA.TsB.Value = 0
-        RufBA.TsT.Text = "OK"
+        MainForm.TsB.Value = 0
+        MainForm.TsT.Text = "OK"
 
         Me.Cursor = Cursors.Default
 
@@ -477,7 +477,7 @@ Partial Public Class Fares
     ''' </summary>
     Private Sub DataGridViewFare_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewFare.CellMouseClick
         Dim msg As String
-        Dim RufBA As MDIParent1
+        Dim MainForm As MDIParent1
 
         ' On a header click RowIndex is -1, so this read throws and the exception is ignored. The
         ' check below then leaves.
@@ -522,9 +522,9 @@ Partial Public Class Fares
             TaxCalc.ShowDialog()
         End If
         If e.ColumnIndex = 14 Then
-            RufBA = Me.MdiParent
+            MainForm = Me.MdiParent
             ' This must be set before the dialog is shown.
-            ConnectTo = RufBA.ToolStripComboBoxOffice.Text
+            ConnectTo = MainForm.ToolStripComboBoxOffice.Text
             Me.Cursor = Cursors.WaitCursor
 
             Rules.ShowDialog()
@@ -537,11 +537,11 @@ Partial Public Class Fares
             msg = ""
             Clipboard.Clear()
 
-            RufBA = Me.MdiParent
+            MainForm = Me.MdiParent
 
             ' For AMADEUS, the availability screen stored in column 17 is copied as it is when
             ' present. Otherwise a command is built, with the return date after "*".
-            If RufBA.ToolStripComboBoxCRS.Text = "AMADEUS" Then
+            If MainForm.ToolStripComboBoxCRS.Text = "AMADEUS" Then
                 If Len(DataGridViewFare.Rows(e.RowIndex).Cells(17).Value) > 0 Then
                     msg = DataGridViewFare.Rows(e.RowIndex).Cells(17).Value
                 Else
@@ -551,13 +551,13 @@ Partial Public Class Fares
                     End If
 
                 End If
-            ElseIf RufBA.ToolStripComboBoxCRS.Text = "SABRE" Then
+            ElseIf MainForm.ToolStripComboBoxCRS.Text = "SABRE" Then
                 ' The SABRE command puts the passenger count before the class, after "-".
                 msg = "1S" & airDate(POutDate, 1) & PFrCityCode & PToCityCode & "-" & TextBoxNoOfPax.Text & PFareClass & "/A" & PAirline & "/B"
                 If IsDate(TextBoxReturnDate.Text) Then
                     msg = msg & "*" & airDate(TextBoxReturnDate.Text, 1)
                 End If
-            ElseIf RufBA.ToolStripComboBoxCRS.Text = "WORLDSPAN" Then
+            ElseIf MainForm.ToolStripComboBoxCRS.Text = "WORLDSPAN" Then
                 msg = "AN" & airDate(POutDate, 1) & PFrCityCode & PToCityCode & "/C" & PFareClass & "/A" & PAirline & "/B" & TextBoxNoOfPax.Text
                 If IsDate(TextBoxReturnDate.Text) Then
                     msg = msg & "*" & airDate(TextBoxReturnDate.Text, 1)

@@ -19,7 +19,7 @@ Public Class ReportFrm
 
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonBalance.Click
+    Private Sub ToolStripButtonBalance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonBalance.Click
 
         Me.Cursor = Cursors.WaitCursor
         Me.balance1.DataSourceConnections.Item(0).SetConnection("203.0.113.10\SQLEXPRESS", "SuitCaseMain", "<db-user>", "<db-password>")

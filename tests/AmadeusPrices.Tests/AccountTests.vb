@@ -1,4 +1,4 @@
-' Issue 8: the Account tab, the Print window and News.
+' The Account tab, the Print window and News.
 <Collection("App")>
 Public Class AccountTests
     ReadOnly Property Print As ReportFrm

@@ -1,4 +1,4 @@
-' Issue 4: the Airfares tab's field handlers, names from Cities and Carriers, calendars and the
+' The Airfares tab's field handlers, names from Cities and Carriers, calendars and the
 ' Amadeus FXC button.
 <Collection("App")>
 Public Class AirfareFieldTests

@@ -1,6 +1,6 @@
 Imports System.Globalization
 
-' Issue 3: fare search, rules, booking entries and the tax calculator, against the FareServices
+' Fare search, rules, booking entries and the tax calculator, against the FareServices
 ' stand-in (stubs/FareServices/data/fares.csv: CPH-FRA holds eight fares valid until 2099).
 <Collection("App")>
 Public Class FareTests

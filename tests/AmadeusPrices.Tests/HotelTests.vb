@@ -1,4 +1,4 @@
-' Issue 5: hotel search and a hotel's prices (stubs/FareServices/data/hotels.csv).
+' Hotel search and a hotel's prices (stubs/FareServices/data/hotels.csv).
 <Collection("App")>
 Public Class HotelTests
     ' A three-night stay searched with Button14 on the Hotels tab.

@@ -1,4 +1,4 @@
-' Issue 2: the start and MainModule's helpers.
+' The start and MainModule's helpers.
 <Collection("App")>
 Public Class StartTests
     <Fact> Sub StartOpensMainWindowHoldingFares()

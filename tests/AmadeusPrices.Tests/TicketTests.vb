@@ -1,4 +1,4 @@
-' Issue 6: a PNR's TQTs and issuing the marked one (stubs/FareServices/data/pnrs.csv). Only this
+' A PNR's TQTs and issuing the marked one (stubs/FareServices/data/pnrs.csv). Only this
 ' class issues, XYZ789 once; the stand-in keeps that in memory until it stops.
 <Collection("App")>
 Public Class TicketTests

@@ -1,4 +1,4 @@
-' Issue 7: visa rules (stubs/FareServices/data/visa.csv) and the map box. Mono's WebBrowser has no
+' Visa rules (stubs/FareServices/data/visa.csv) and the map box. Mono's WebBrowser has no
 ' engine here, so where Show navigates to is not seen.
 <Collection("App")>
 Public Class VisaMapTests
